@@ -63,7 +63,6 @@ Partial Class Form1
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TênCôngTyDataGridViewTextBoxColumn, Me.ĐịaChỉDataGridViewTextBoxColumn, Me.CNTuynelDataGridViewTextBoxColumn, Me.CNVSBKDataGridViewTextBoxColumn, Me.CNHoffmanDataGridViewTextBoxColumn, Me.ThủCôngDataGridViewTextBoxColumn})
-        Me.DataGridView1.DataSource = Me.DanhBaBindingSource
         Me.DataGridView1.Location = New System.Drawing.Point(12, 12)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.RowTemplate.Height = 24
@@ -72,15 +71,14 @@ Partial Class Form1
         '
         'DanhBaBindingSource
         '
-        Me.DanhBaBindingSource.DataMember = "danh ba"
         Me.DanhBaBindingSource.DataSource = Me.BindingSource1
+        Me.DanhBaBindingSource.DataMember = "danh ba"
         '
         'DataGridView2
         '
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NgàyDataGridViewTextBoxColumn, Me.VậnTốcKhíThảiTrungBìnhmsDataGridViewTextBoxColumn, Me.DiệnTíchTDMặtCắtNgangThânỐngKhóiTạiVịTríĐom2DataGridViewTextBoxColumn, Me.LưuLượngThểTíchKhíThảim3hDataGridViewTextBoxColumn, Me.CôngSuấtNhàMáykgSảnPhẩmhDataGridViewTextBoxColumn, Me.NồngĐộCO2TrongKhíThảiỐngKhóimgm3DataGridViewTextBoxColumn, Me.HệSốPhátThảiKhíCO2gCO2kgSảnPhẩmDataGridViewTextBoxColumn})
-        Me.DataGridView2.DataSource = Me.G1BindingSource
         Me.DataGridView2.Location = New System.Drawing.Point(12, 223)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.RowTemplate.Height = 24
@@ -154,8 +152,8 @@ Partial Class Form1
         '
         'G1BindingSource
         '
-        Me.G1BindingSource.DataMember = "g1"
         Me.G1BindingSource.DataSource = Me.HsphatthaiDataSetBindingSource
+        Me.G1BindingSource.DataMember = "g1"
         '
         'G1TableAdapter
         '

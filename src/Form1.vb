@@ -9,6 +9,8 @@ Public Class Form1
         ' appending.
         Me.G1TableAdapter.Fill(Me.HsphatthaiDataSet.g1)
         Me.Danh_baTableAdapter.Fill(Me.DanhsachDataSet.danh_ba)
+        Me.DataGridView1.DataSource = Me.DanhBaBindingSource
+        Me.DataGridView2.DataSource = Me.G1BindingSource
 
     End Sub
 End Class
