@@ -30,9 +30,7 @@ Public Class TableAdapterTests
 
     <Fact>
     Public Sub FillFromADatabaseWithoutTheTableFails()
-        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        File.Delete(Path.Combine(NewDataDirectory(), "danhsach.db"))
         Dim adapter As New danhsachDataSetTableAdapters.danh_baTableAdapter()
         Assert.Throws(Of SqliteException)(Function() adapter.Fill(New danhsachDataSet().danh_ba))
     End Sub
